@@ -37,6 +37,7 @@ Public Class Form1
             Graph1.DrawString(Y, drawFont, drawBrush, 10, Y)
             Y = Y + 50
         Loop
+        Graph1.Dispose()
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
@@ -86,6 +87,7 @@ Public Class Form1
             Graph1.DrawLine(Pen1, -5, Y, 5, Y)
             Y = Y + 50
         Loop
+        Graph1.Dispose()
 
 
     End Sub

@@ -53,6 +53,7 @@ Public Class Form1
             ' height; the curve ends are clipped.
             Graph1.DrawEllipse(Pen1, X * 100, Y * 100, 1, 1)
         Next
+        Graph1.Dispose()
 
     End Sub
 

@@ -1,13 +1,18 @@
 Public Class Form1
     ''' <summary>
-    ''' Set only in Button1_Click; the other handlers draw through it, so Button1 must run first.
+    ''' Set when the form loads and anew in Button1_Click; every handler draws through it.
     ''' </summary>
     Dim Graph1 As Graphics
     Dim Pen1 As New Pen(Color.Black, 3)
     Dim Brush1 As New SolidBrush(Color.Black)
     Dim X, Y As Integer
 
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Graph1 = PictureBox1.CreateGraphics
+    End Sub
+
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Graph1.Dispose()
         Graph1 = PictureBox1.CreateGraphics
         Graph1.Clear(Color.White)
 

@@ -43,6 +43,8 @@ Public Class Form1Tests
     Public Sub Buttons2To5_MoveThePointOnePixelAndShowIt()
         Using f As New Управление_без_обратной_связи.Form1()
             Open(f)
+            Press(f, "Button3")
+            Assert.Equal(New Point(0, 1), Shown(f))
             Place(f)
             For Each move In {("Button2", 0, -1), ("Button3", 0, 1), ("Button4", -1, 0), ("Button5", 1, 0)}
                 Dim before = Shown(f)
@@ -57,6 +59,7 @@ Public Class Form1Tests
     Public Sub Button6_DrawsThePointAgainWhereTheLabelsSay()
         Using f As New Управление_без_обратной_связи.Form1()
             Open(f)
+            Press(f, "Button6")
             Place(f)
             Assert.Equal(New Point(Shown(f).X + 1, Shown(f).Y + 1), Drawn(f, "Button6"))
         End Using
