@@ -17,7 +17,7 @@ Namespace My
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
         Protected Overrides Sub OnCreateMainForm()
-            Me.MainForm = Global.Системы_координат.My.MyProject.Forms.Form1
+            Me.MainForm = Global.Системы_координат.Form1
         End Sub
     End Class
 End Namespace
